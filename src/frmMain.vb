@@ -65,16 +65,16 @@ Public Class frmMain
             ' Converts the text to Double, so fractional scores are kept.
             intScore = txtScore.Text
 
-            ' Bounds are inclusive: 100 gives "A", while 101 or -1 shows the range warning.
+            ' Each band runs up to the next one, so 89.5 gives "B"; 0 and 100 are inclusive, while 101 or -1 shows the range warning.
             If intScore >= 90 And intScore <= 100 Then
                 txtLetterGrade.Text = "A"
-            ElseIf intScore >= 80 And intScore <= 89 Then
+            ElseIf intScore >= 80 And intScore < 90 Then
                 txtLetterGrade.Text = "B"
-            ElseIf intScore >= 70 And intScore <= 79 Then
+            ElseIf intScore >= 70 And intScore < 80 Then
                 txtLetterGrade.Text = "C"
-            ElseIf intScore >= 60 And intScore <= 69 Then
+            ElseIf intScore >= 60 And intScore < 70 Then
                 txtLetterGrade.Text = "D"
-            ElseIf intScore >= 0 And intScore <= 59 Then
+            ElseIf intScore >= 0 And intScore < 60 Then
                 txtLetterGrade.Text = "F"
             Else
                 MessageBox.Show("Number Out of Valid Range", "Number Out of Valid Range")

@@ -97,6 +97,7 @@ Public Class FrmMainTests
     <InlineData("100", "A")>
     <InlineData("90", "A")>
     <InlineData("89", "B")>
+    <InlineData("89.5", "B")>
     <InlineData("75", "C")>
     <InlineData("65", "D")>
     <InlineData("0", "F")>
