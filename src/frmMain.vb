@@ -60,21 +60,21 @@ Public Class frmMain
                 Return
             End If
 
-            Dim intScore As Double
+            Dim dblScore As Double
 
             ' Converts the text to Double, so fractional scores are kept.
-            intScore = txtScore.Text
+            dblScore = txtScore.Text
 
             ' Each band runs up to the next one, so 89.5 gives "B"; 0 and 100 are inclusive, while 101 or -1 shows the range warning.
-            If intScore >= 90 And intScore <= 100 Then
+            If dblScore >= 90 And dblScore <= 100 Then
                 txtLetterGrade.Text = "A"
-            ElseIf intScore >= 80 And intScore < 90 Then
+            ElseIf dblScore >= 80 And dblScore < 90 Then
                 txtLetterGrade.Text = "B"
-            ElseIf intScore >= 70 And intScore < 80 Then
+            ElseIf dblScore >= 70 And dblScore < 80 Then
                 txtLetterGrade.Text = "C"
-            ElseIf intScore >= 60 And intScore < 70 Then
+            ElseIf dblScore >= 60 And dblScore < 70 Then
                 txtLetterGrade.Text = "D"
-            ElseIf intScore >= 0 And intScore < 60 Then
+            ElseIf dblScore >= 0 And dblScore < 60 Then
                 txtLetterGrade.Text = "F"
             Else
                 MessageBox.Show("Number Out of Valid Range", "Number Out of Valid Range")
